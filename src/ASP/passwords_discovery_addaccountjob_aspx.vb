@@ -7,6 +7,7 @@ Namespace ASP
     <System.Runtime.CompilerServices.CompilerGlobalScope>
     Partial Public Class passwords_discovery_addaccountjob_aspx
         Inherits Global.passwords_discovery_addaccountjob
+        Implements Global.System.Web.SessionState.IRequiresSessionState
 
         Private Shared __initialized As Boolean
         ''' <summary>
@@ -69,7 +70,7 @@ Namespace ASP
             End If
         End Function
 
-        Private Sub __PageInspector_SetTraceData(parameters As Object())
+        Private Sub __PageInspector_SetTraceData(ParamArray parameters As Object())
             ' Invoke gets Nothing as its target, so SetTraceData is called as a static method, and
             ' only when the lookup succeeded.
             If __PageInspector_SetTraceDataMethod IsNot Nothing Then
