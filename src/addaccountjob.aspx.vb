@@ -658,7 +658,7 @@ Partial Class passwords_discovery_addaccountjob
         Dim nextRunTime As DateTime
         Dim currentRunTime As DateTime
 
-        Dim scheduleDate As DateTime = Passwordstate.Common.GetCurrentDateTime()
+        Dim scheduleDate As DateTime = Passwordstate.Common.GetCurrentDateTime().Date
 
         If Interval.SelectedValue = "D" Then
             nextRunTime = scheduleDate.AddHours(DiscoveryHour.SelectedValue).AddMinutes(DiscoveryMinute.SelectedValue)
@@ -770,7 +770,7 @@ Partial Class passwords_discovery_addaccountjob
             Next
         End If
 
-        RadGrid1.DataSource = Passwordstate.DiscoveryJob.QueryHostsToProcess(IncHostName.Text, IncTagName.Text, ExcHostName.Text, ExcTagName.Text, sb.ToString(), Session("JobType"), Sites.SelectedValue)
+        RadGrid1.DataSource = Passwordstate.DiscoveryJob.QueryHostsToProcess(IncHostName.Text, IncTagName.Text, ExcHostName.Text, ExcTagName.Text, sb.ToString(), Request.QueryString("JobType"), Sites.SelectedValue)
         RadGrid1.Rebind()
     End Sub
 
