@@ -6,8 +6,11 @@ Namespace Passwordstate
 
         ''' <summary>Refuses the request when its session holds no signed-in user.</summary>
         Public Shared Sub QuerySessionStatus(ByVal PagePath As String)
-            If HttpContext.Current.Session("UserID") Is Nothing OrElse HttpContext.Current.Session("UserID").ToString = "" Then
-                Throw New HttpException(401, "Not signed in: " & PagePath)
+            Dim context As HttpContext = HttpContext.Current
+            If context.Session("UserID") Is Nothing OrElse context.Session("UserID").ToString = "" Then
+                context.Response.StatusCode = 401
+                context.Response.Write("Not signed in: " & HttpUtility.HtmlEncode(PagePath))
+                context.Response.End()
             End If
         End Sub
 
