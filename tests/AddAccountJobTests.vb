@@ -8,6 +8,7 @@ Public Class AddAccountJobTests
 
     Private Shared ReadOnly LinuxSystems As String() = {"Debian", "Red Hat Enterprise Linux", "Ubuntu", "macOS"}
     Private Shared ReadOnly WindowsSystems As String() = {"Windows Server 2019", "Windows Server 2022", "Windows 11"}
+    Private Shared ReadOnly AllSystems As String() = LinuxSystems.Concat(WindowsSystems).ToArray()
 
     ''' <summary>Opens the screen on the standard data, checks the first host type and operating system and fills the required fields.</summary>
     Private Shared Function FilledIn(jobType As String) As Browser
@@ -66,7 +67,7 @@ Public Class AddAccountJobTests
         TestData.Write(TestData.Standard())
         Dim page As New Browser("MySQL")
         Assert.Equal({"Linux", "Windows"}, page.Items("HostTypes"))
-        Assert.Equal(LinuxSystems.Concat(WindowsSystems), page.Items("OperatingSystems"))
+        Assert.Equal(AllSystems, page.Items("OperatingSystems"))
         page.Fields("HostTypes") = {"Windows"}
         page.Post("HostTypes")
         Assert.Equal(WindowsSystems, page.Items("OperatingSystems"))
@@ -176,6 +177,123 @@ Public Class AddAccountJobTests
         TestData.Write(data)
         Assert.Equal("/error/recordnotfound.aspx", New Browser("Juniper").Location)
         Assert.Null(New Browser("CiscoIOS").Location)
+    End Sub
+
+    <Fact>
+    Public Sub SaveIsRefusedWithoutAListAndAccountOrWithoutAHostTypeAndOperatingSystem()
+        For Each missing In {"PasswordListComboBox", "PrivilegedAccountCredential"}
+            Dim page = FilledIn("Linux")
+            page.Fields(missing) = {"0"}
+            page.Post("SaveButton")
+            Assert.Contains("alert(""You must select a Password List and Privileged Account Credential before saving."");", page.Html)
+        Next
+        For Each missing In {"HostTypes", "OperatingSystems"}
+            Dim page = FilledIn("Linux")
+            page.Fields.Remove(missing)
+            page.Post("SaveButton")
+            Assert.Contains("alert(""You must select at least one Host Type and Operating System before saving."");", page.Html)
+        Next
+        Assert.Empty(TestData.StoredJobs())
+    End Sub
+
+    <Fact>
+    Public Sub TheStoredJobJoinsItsChoicesAndTakesItsJobTypesScriptsAndAdminGroup()
+        Dim page = FilledIn("MySQL")
+        page.Fields("HostTypes") = {"Linux", "Windows"}
+        page.Post("HostTypes")
+        page.Fields("OperatingSystems") = {"Debian", "Windows 11"}
+        page.Fields("CheckInHour") = {"02"}
+        page.Fields("CheckInMin") = {"30"}
+        Dim job = Saved(page)
+        Assert.Equal({"Debian:Windows 11", "Linux:Windows", "02:30", "MySQL Database Accounts", "Administrators"},
+                     {job("OperatingSystems"), job("HostTypes"), job("StartTime"), job("ActionName"), job("AdminGroupName")})
+        Assert.Equal({8, 19}, {job("ScriptID"), job("ValidationScriptID")})
+
+        page = FilledIn("WindowsAdmin")
+        page.Fields("AdminGroupName") = {""}
+        job = Saved(page)
+        Assert.Equal({"Windows Local Admin Accounts", "Administrators"}, {job("ActionName"), job("AdminGroupName")})
+        Assert.Equal({12, 24}, {job("ScriptID"), job("ValidationScriptID")})
+
+        page = FilledIn("WindowsAdmin")
+        page.Fields("AdminGroupName") = {"Administratoren"}
+        Assert.Equal("Administratoren", Saved(page)("AdminGroupName"))
+    End Sub
+
+    <Fact>
+    Public Sub TheNextRunDateFollowsTheInterval()
+        ' Interval, hour, minute, the day of the week (1 = Sunday) or month (0 = last) that it shows, and the run after Tuesday 2026-11-10 12:00.
+        Dim cases = {
+            ({"D", "09", "30", ""}, #11/11/2026 09:30#),
+            ({"D", "15", "00", ""}, #11/10/2026 15:00#),
+            ({"W", "10", "00", "2"}, #11/16/2026 10:00#),
+            ({"W", "08", "00", "5"}, #11/12/2026 08:00#),
+            ({"M", "09", "00", "5"}, #12/05/2026 09:00#),
+            ({"M", "09", "00", "31"}, #11/30/2026 09:00#),
+            ({"M", "23", "45", "0"}, #11/30/2026 23:45#)}
+        For Each schedule In cases
+            Dim page = FilledIn("Linux")
+            page.Fields("Interval") = {schedule.Item1(0)}
+            page.Post("Interval")
+            page.Fields("DiscoveryHour") = {schedule.Item1(1)}
+            page.Fields("DiscoveryMinute") = {schedule.Item1(2)}
+            For Each dayField In {"DayOfWeek", "DayOfMonth"}.Where(AddressOf page.Fields.ContainsKey)
+                page.Fields(dayField) = {schedule.Item1(3)}
+            Next
+            Assert.Equal(schedule.Item2, CDate(Saved(page)("NextRunDate")))
+        Next
+    End Sub
+
+    <Fact>
+    Public Sub OnlyTheSitesListsThatAreNotFoldersNorPrivateAndHaveResetsAreOffered()
+        Dim data = TestData.Standard()
+        data.Tables("PasswordLists").Rows.Add(12, "Network", "\IT", "", 0, False, True, False, True, "network.png")
+        data.Tables("PasswordLists").Rows.Add(13, "IT", "\", "", 0, True, True, False, True, "")
+        data.Tables("PasswordLists").Rows.Add(14, "Mine", "\", "", 0, False, True, True, True, "")
+        data.Tables("PasswordLists").Rows.Add(15, "Archive", "\", "", 0, False, False, False, True, "")
+        TestData.Write(data)
+        Assert.Equal({"-- Select Password List --", "\IT\Network", "\Servers"}, New Browser("Linux").Items("PasswordListComboBox"))
+    End Sub
+
+    <Fact>
+    Public Sub EachJobTypeOffersItsHostTypesAndOperatingSystemsButNeverThe2003Ones()
+        TestData.Write(TestData.Standard())
+        Dim network = {"Router", "Switch"}, firewall = {"Firewall"}, linux = {"Linux"}, windows = {"Windows"}, both = {"Linux", "Windows"}
+        Dim offered = {
+            ("CiscoIOS", network, {"Cisco IOS"}), ("HPH3C", network, {"HP H3C"}), ("Juniper", network, {"Junos"}),
+            ("Fortigate", firewall, {"Fortigate"}), ("SonicWALL", firewall, {"SonicWALL"}), ("Linux", linux, LinuxSystems),
+            ("MSSQL", windows, WindowsSystems), ("WindowsAdmin", windows, WindowsSystems), ("MariaDB", both, AllSystems),
+            ("MySQL", both, AllSystems), ("Oracle", both, AllSystems), ("PostgreSQL", both, AllSystems)}
+        For Each jobType In offered
+            Dim page As New Browser(jobType.Item1)
+            Assert.Equal(jobType.Item2, page.Items("HostTypes"))
+            Assert.Equal(jobType.Item3, page.Items("OperatingSystems"))
+        Next
+    End Sub
+
+    <Fact>
+    Public Sub QueryHostsFiltersBySiteSystemHostNameTagAndDatabaseServer()
+        TestData.Write(TestData.Standard())
+        Dim page As New Browser("Linux")
+        page.Fields("OperatingSystems") = {"Debian", "Ubuntu"}
+        Dim steps = {
+            ("", "", "", "", {"web01.corp.local", "web02.corp.local", "db01.corp.local", "app01.lab.local"}),
+            ("CORP.local", "", "", "", {"web01.corp.local", "web02.corp.local", "db01.corp.local"}),
+            ("CORP.local", "web", "", "", {"web01.corp.local", "web02.corp.local"}),
+            ("CORP.local", "web", "", "dmz", {"web01.corp.local"}),
+            ("", "", "web", "", {"db01.corp.local", "app01.lab.local"})}
+        For Each filters In steps
+            page.Fields("IncHostName") = {filters.Item1}
+            page.Fields("IncTagName") = {filters.Item2}
+            page.Fields("ExcHostName") = {filters.Item3}
+            page.Fields("ExcTagName") = {filters.Item4}
+            page.Post("QueryButton")
+            Assert.Equal(filters.Item5, HostNames(page))
+        Next
+        page = New Browser("MySQL")
+        page.Fields("OperatingSystems") = {"Debian", "Ubuntu", "Windows Server 2022"}
+        page.Post("QueryButton")
+        Assert.Equal({"db01.corp.local"}, HostNames(page))
     End Sub
 
 End Class

@@ -12,7 +12,7 @@ Public Class TestData
 
     ''' <summary>
     ''' Internal (site 0) and Branch Office (site 1, maintenance 22 to 4): a usable password list and a
-    ''' privileged account of the signed-in user at each, and hosts at Internal.
+    ''' privileged account of the signed-in user at each (and one of other users), and hosts.
     ''' </summary>
     Public Shared Function Standard() As DataSet
         Dim data = Shipped()
@@ -21,6 +21,7 @@ Public Class TestData
         data.Tables("PasswordLists").Rows.Add(11, "Branch Servers", "\Branch", "Branch accounts", 1, False, True, False, False, "")
         data.Tables("PrivilegedAccounts").Rows.Add(20, "Domain Admin", "corp\admin", 0, "admin")
         data.Tables("PrivilegedAccounts").Rows.Add(21, "Branch Admin", "branch\admin", 1, "admin")
+        data.Tables("PrivilegedAccounts").Rows.Add(22, "Helpdesk", "corp\helpdesk", 0, "helpdesk;someone")
         data.Tables("Hosts").Rows.Add(30, "web01.corp.local", "web", "Debian", 0, "")
         data.Tables("Hosts").Rows.Add(31, "web02.corp.local", "web;dmz", "Ubuntu", 0, "")
         data.Tables("Hosts").Rows.Add(32, "db01.corp.local", "database", "Debian", 0, "MySQL")
