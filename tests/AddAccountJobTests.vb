@@ -14,8 +14,7 @@ Public Class AddAccountJobTests
     Private Shared Function FilledIn(jobType As String) As Browser
         TestData.Write(TestData.Standard())
         Dim page As New Browser(jobType)
-        page.Fields("HostTypes") = {page.Items("HostTypes")(0)}
-        page.Post("HostTypes")
+        page.Change("HostTypes", {page.Items("HostTypes")(0)})
         page.Fields("OperatingSystems") = {page.Items("OperatingSystems")(0)}
         page.Fields("JobName") = {"Nightly discovery"}
         page.Fields("JobDescription") = {"Finds new accounts"}
@@ -68,8 +67,7 @@ Public Class AddAccountJobTests
         Dim page As New Browser("MySQL")
         Assert.Equal({"Linux", "Windows"}, page.Items("HostTypes"))
         Assert.Equal(AllSystems, page.Items("OperatingSystems"))
-        page.Fields("HostTypes") = {"Windows"}
-        page.Post("HostTypes")
+        page.Change("HostTypes", {"Windows"})
         Assert.Equal(WindowsSystems, page.Items("OperatingSystems"))
     End Sub
 
@@ -78,8 +76,7 @@ Public Class AddAccountJobTests
         TestData.Write(TestData.Standard())
         Dim page As New Browser("Linux")
         Assert.False(page.Shows("MaintenanceWindowDiv"))
-        page.Fields("Sites") = {"1"}
-        page.Post("Sites")
+        page.Change("Sites", {"1"})
         Assert.Equal({"-- Select Password List --", "\Branch\Branch Servers"}, page.Items("PasswordListComboBox"))
         Assert.Equal({"-- Select Privileged Account Credential --", "Branch Admin"}, page.Items("PrivilegedAccountCredential"))
         Assert.Contains("Starts at 22:00, and finishes at 4:00.", page.Html)
@@ -89,13 +86,10 @@ Public Class AddAccountJobTests
     Public Sub PickingAListWithoutAResetScheduleWarns()
         TestData.Write(TestData.Standard())
         Dim page As New Browser("Linux")
-        page.Fields("PasswordListComboBox") = {"10"}
-        page.Post("PasswordListComboBox")
+        page.Change("PasswordListComboBox", {"10"})
         Assert.DoesNotContain("ShowResetOptionsWarning();", page.Html)
-        page.Fields("Sites") = {"1"}
-        page.Post("Sites")
-        page.Fields("PasswordListComboBox") = {"11"}
-        page.Post("PasswordListComboBox")
+        page.Change("Sites", {"1"})
+        page.Change("PasswordListComboBox", {"11"})
         Assert.Contains("ShowResetOptionsWarning();", page.Html)
     End Sub
 
@@ -105,8 +99,7 @@ Public Class AddAccountJobTests
         Dim page As New Browser("Linux")
         page.Fields.Remove("PasswordResetEnabled")
         page.Post("PasswordResetEnabled")
-        page.Fields("PasswordResetEnabled") = {"on"}
-        page.Post("PasswordResetEnabled")
+        page.Change("PasswordResetEnabled", {"on"})
         Assert.Equal("True", page.Value("ResetPassword"))
         page.Fields.Remove("PasswordResetEnabled")
         page.Post("PasswordResetEnabled")
@@ -118,8 +111,7 @@ Public Class AddAccountJobTests
         TestData.Write(TestData.Standard())
         Dim page As New Browser("Linux")
         For Each interval In {"D", "W", "M"}
-            page.Fields("Interval") = {interval}
-            page.Post("Interval")
+            page.Change("Interval", {interval})
             Assert.Equal({interval = "D", interval = "W", interval = "M"}, {page.Shows("DailyDiv"), page.Shows("WeeklyDiv"), page.Shows("MonthlyDiv")})
         Next
     End Sub
@@ -199,8 +191,7 @@ Public Class AddAccountJobTests
     <Fact>
     Public Sub TheStoredJobJoinsItsChoicesAndTakesItsJobTypesScriptsAndAdminGroup()
         Dim page = FilledIn("MySQL")
-        page.Fields("HostTypes") = {"Linux", "Windows"}
-        page.Post("HostTypes")
+        page.Change("HostTypes", {"Linux", "Windows"})
         page.Fields("OperatingSystems") = {"Debian", "Windows 11"}
         page.Fields("CheckInHour") = {"02"}
         page.Fields("CheckInMin") = {"30"}
@@ -233,8 +224,7 @@ Public Class AddAccountJobTests
             ({"M", "23", "45", "0"}, #11/30/2026 23:45#)}
         For Each schedule In cases
             Dim page = FilledIn("Linux")
-            page.Fields("Interval") = {schedule.Item1(0)}
-            page.Post("Interval")
+            page.Change("Interval", {schedule.Item1(0)})
             page.Fields("DiscoveryHour") = {schedule.Item1(1)}
             page.Fields("DiscoveryMinute") = {schedule.Item1(2)}
             For Each dayField In {"DayOfWeek", "DayOfMonth"}.Where(AddressOf page.Fields.ContainsKey)

@@ -24,6 +24,12 @@ Public Class Browser
         Take(client.PostAsync(pageUrl, New StringContent(body, Text.Encoding.UTF8, "application/x-www-form-urlencoded")).Result)
     End Sub
 
+    ''' <summary>Sets a control's values and posts the form back, as its automatic postback does.</summary>
+    Public Sub Change(name As String, values As String())
+        Fields(name) = values
+        Post(name)
+    End Sub
+
     ''' <summary>The texts of a select's options, or of a checkbox list's labels.</summary>
     Public Function Items(name As String) As String()
         Dim list = Regex.Match(Html, "<(select|div) id=""" & name & """.*?</\1>", RegexOptions.Singleline).Value

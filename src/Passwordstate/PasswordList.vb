@@ -4,7 +4,7 @@ Namespace Passwordstate
 
         ''' <summary>Every password list and folder; the callers do their own filtering.</summary>
         Public Shared Function GetBasicPasswordListInformation() As DataTable
-            Return Common.QueryTable("PasswordLists", Function(row) True)
+            Return Common.ReadData().Tables("PasswordLists")
         End Function
 
     End Class
