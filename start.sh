@@ -11,7 +11,7 @@ mkdir -p run/$PORT
 sed -e "s/HTTP_PORT/$PORT/g" -e "s/FASTCGI_PORT/$((PORT + 1))/g" nginx.conf > run/$PORT/nginx.conf
 trap 'kill $(jobs -p) 2>/dev/null; wait' EXIT
 trap 'exit 1' INT TERM
-MONO_IOMAP=all ${HOST_TIME:+faketime -f "$HOST_TIME"} fastcgi-mono-server4 --applications=/:"$SITE" --socket=tcp:127.0.0.1:$((PORT + 1)) &
+${HOST_TIME:+faketime -f "$HOST_TIME"} fastcgi-mono-server4 --applications=/:"$SITE" --socket=tcp:127.0.0.1:$((PORT + 1)) &
 nginx -p "$PWD" -c run/$PORT/nginx.conf &
 echo "Serving http://127.0.0.1:$PORT/passwords/discovery/addaccountjob.aspx?JobType=Linux"
 wait -n
