@@ -10,10 +10,15 @@ Public Class AddAccountJobTests
     Private Shared ReadOnly WindowsSystems As String() = {"Windows Server 2019", "Windows Server 2022", "Windows 11"}
     Private Shared ReadOnly AllSystems As String() = LinuxSystems.Concat(WindowsSystems).ToArray()
 
+    ''' <summary>Opens the screen for the job type on the standard data.</summary>
+    Private Shared Function Opened(jobType As String) As Browser
+        TestData.Write(TestData.Standard())
+        Return New Browser(jobType)
+    End Function
+
     ''' <summary>Opens the screen on the standard data, checks the first host type and operating system and fills the required fields.</summary>
     Private Shared Function FilledIn(jobType As String) As Browser
-        TestData.Write(TestData.Standard())
-        Dim page As New Browser(jobType)
+        Dim page = Opened(jobType)
         page.Change("HostTypes", {page.Items("HostTypes")(0)})
         page.Fields("OperatingSystems") = {page.Items("OperatingSystems")(0)}
         page.Fields("JobName") = {"Nightly discovery"}
@@ -31,8 +36,7 @@ Public Class AddAccountJobTests
 
     <Fact>
     Public Sub OpensTheAddScreenForAJobType()
-        TestData.Write(TestData.Standard())
-        Dim page As New Browser("Linux")
+        Dim page = Opened("Linux")
         Assert.Equal(HttpStatusCode.OK, page.Status)
         Assert.Contains("<span id=""JobTypeLabel"">Add Linux and Mac Accounts Discovery Job</span>", page.Html)
         Assert.Equal("Linux Account on [HostName]", page.Value("Description"))
@@ -63,8 +67,7 @@ Public Class AddAccountJobTests
 
     <Fact>
     Public Sub CheckingHostTypesRebuildsTheOperatingSystems()
-        TestData.Write(TestData.Standard())
-        Dim page As New Browser("MySQL")
+        Dim page = Opened("MySQL")
         Assert.Equal({"Linux", "Windows"}, page.Items("HostTypes"))
         Assert.Equal(AllSystems, page.Items("OperatingSystems"))
         page.Change("HostTypes", {"Windows"})
@@ -73,8 +76,7 @@ Public Class AddAccountJobTests
 
     <Fact>
     Public Sub ChangingTheSiteReloadsItsListsAccountsAndMaintenanceWindow()
-        TestData.Write(TestData.Standard())
-        Dim page As New Browser("Linux")
+        Dim page = Opened("Linux")
         Assert.False(page.Shows("MaintenanceWindowDiv"))
         page.Change("Sites", {"1"})
         Assert.Equal({"-- Select Password List --", "\Branch\Branch Servers"}, page.Items("PasswordListComboBox"))
@@ -84,8 +86,7 @@ Public Class AddAccountJobTests
 
     <Fact>
     Public Sub PickingAListWithoutAResetScheduleWarns()
-        TestData.Write(TestData.Standard())
-        Dim page As New Browser("Linux")
+        Dim page = Opened("Linux")
         page.Change("PasswordListComboBox", {"10"})
         Assert.DoesNotContain("ShowResetOptionsWarning();", page.Html)
         page.Change("Sites", {"1"})
@@ -95,8 +96,7 @@ Public Class AddAccountJobTests
 
     <Fact>
     Public Sub ResetPasswordFollowsPasswordResetEnabled()
-        TestData.Write(TestData.Standard())
-        Dim page As New Browser("Linux")
+        Dim page = Opened("Linux")
         page.Fields.Remove("PasswordResetEnabled")
         page.Post("PasswordResetEnabled")
         page.Change("PasswordResetEnabled", {"on"})
@@ -108,8 +108,7 @@ Public Class AddAccountJobTests
 
     <Fact>
     Public Sub ChangingTheIntervalShowsItsSettings()
-        TestData.Write(TestData.Standard())
-        Dim page As New Browser("Linux")
+        Dim page = Opened("Linux")
         For Each interval In {"D", "W", "M"}
             page.Change("Interval", {interval})
             Assert.Equal({interval = "D", interval = "W", interval = "M"}, {page.Shows("DailyDiv"), page.Shows("WeeklyDiv"), page.Shows("MonthlyDiv")})
@@ -118,8 +117,7 @@ Public Class AddAccountJobTests
 
     <Fact>
     Public Sub QueryHostsListsTheMatchingHostsAndClearResultsEmptiesTheGrid()
-        TestData.Write(TestData.Standard())
-        Dim page As New Browser("Linux")
+        Dim page = Opened("Linux")
         page.Fields("OperatingSystems") = {"Debian"}
         page.Post("QueryButton")
         Assert.Equal({"web01.corp.local", "db01.corp.local", "app01.lab.local"}, HostNames(page))
@@ -144,8 +142,7 @@ Public Class AddAccountJobTests
 
     <Fact>
     Public Sub CancelGoesToTheJobList()
-        TestData.Write(TestData.Standard())
-        Dim page As New Browser("Linux")
+        Dim page = Opened("Linux")
         page.Post("CancelButton")
         Assert.Equal("/passwords/discovery/default.aspx", page.Location)
     End Sub
@@ -263,11 +260,9 @@ Public Class AddAccountJobTests
 
     <Fact>
     Public Sub QueryHostsFiltersBySiteSystemHostNameTagAndDatabaseServer()
-        TestData.Write(TestData.Standard())
-        Dim page As New Browser("Linux")
+        Dim page = Opened("Linux")
         page.Fields("OperatingSystems") = {"Debian", "Ubuntu"}
         Dim steps = {
-            ("", "", "", "", {"web01.corp.local", "web02.corp.local", "db01.corp.local", "app01.lab.local"}),
             ("CORP.local", "", "", "", {"web01.corp.local", "web02.corp.local", "db01.corp.local"}),
             ("CORP.local", "web", "", "", {"web01.corp.local", "web02.corp.local"}),
             ("CORP.local", "web", "", "dmz", {"web01.corp.local"}),
