@@ -690,8 +690,8 @@ Partial Class passwords_discovery_addaccountjob
                 scheduleDate = GetLastDayOfMonth(strMonth, strYear)
                 nextRunTime = scheduleDate.AddHours(DiscoveryHour.SelectedValue).AddMinutes(DiscoveryMinute.SelectedValue)
                 If nextRunTime < Passwordstate.Common.GetCurrentDateTime() Then
-                    ' If this month's run time has already passed, the run moves on one month.
-                    nextRunTime = nextRunTime.AddMonths(1)
+                    ' If this month's run time has already passed, the run moves to the last day of next month.
+                    nextRunTime = GetLastDayOfMonth(strMonth + 1, strYear).AddHours(DiscoveryHour.SelectedValue).AddMinutes(DiscoveryMinute.SelectedValue)
                 End If
             Else
                 ' This is not a last of month job
@@ -709,7 +709,8 @@ Partial Class passwords_discovery_addaccountjob
                 End If
                 nextRunTime = scheduleDate.AddHours(DiscoveryHour.SelectedValue).AddMinutes(DiscoveryMinute.SelectedValue)
                 If nextRunTime < Passwordstate.Common.GetCurrentDateTime() Then
-                    nextRunTime = nextRunTime.AddMonths(1)
+                    ' A day that this month lacks is in the next one, as every shorter month is followed by one of 31 days.
+                    nextRunTime = If(isValid, nextRunTime.AddMonths(1), DateSerial(strYear, strMonth + 1, DayOfMonth.SelectedValue).AddHours(DiscoveryHour.SelectedValue).AddMinutes(DiscoveryMinute.SelectedValue))
                 End If
             End If
         End If
