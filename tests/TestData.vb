@@ -5,9 +5,7 @@
 Public Class TestData
 
     Public Shared Function Shipped() As DataSet
-        Dim data As New DataSet
-        data.ReadXml(Environment.GetEnvironmentVariable("APP_SHIPPED_DATA"), XmlReadMode.ReadSchema)
-        Return data
+        Return Read("APP_SHIPPED_DATA")
     End Function
 
     ''' <summary>
@@ -36,9 +34,13 @@ Public Class TestData
     End Sub
 
     Public Shared Function StoredJobs() As DataRowCollection
+        Return Read("APP_DATA_FILE").Tables("DiscoveryJobs").Rows
+    End Function
+
+    Private Shared Function Read(fileVariable As String) As DataSet
         Dim data As New DataSet
-        data.ReadXml(Environment.GetEnvironmentVariable("APP_DATA_FILE"), XmlReadMode.ReadSchema)
-        Return data.Tables("DiscoveryJobs").Rows
+        data.ReadXml(Environment.GetEnvironmentVariable(fileVariable), XmlReadMode.ReadSchema)
+        Return data
     End Function
 
 End Class
