@@ -35,9 +35,9 @@ Partial Class passwords_discovery_addaccountjob
             QueryScripts()
 
             'Set the title of this add screen 
-            Dim argType As String
-            argType = Request.QueryString("JobType")
-            Select Case argType
+            Dim strJobType As String
+            strJobType = Request.QueryString("JobType")
+            Select Case strJobType
                 Case "CiscoIOS"
                     JobTypeLabel.Text = "Add Cisco IOS Accounts Discovery Job"
                     Description.Text = "Cisco Account on [HostName]"
@@ -158,15 +158,15 @@ Partial Class passwords_discovery_addaccountjob
             intCounter = intCounter + 1
         Next
 
-        Dim cbItem3 As New RadComboBoxItem
-        cbItem3.Text = "Internal"
-        cbItem3.Value = "0"
-        cbItem3.Selected = True
-        cbItem3.Attributes.Add("MaintenanceStart", "")
-        cbItem3.Attributes.Add("MaintenanceFinish", "")
+        Dim cbInternal As New RadComboBoxItem
+        cbInternal.Text = "Internal"
+        cbInternal.Value = "0"
+        cbInternal.Selected = True
+        cbInternal.Attributes.Add("MaintenanceStart", "")
+        cbInternal.Attributes.Add("MaintenanceFinish", "")
         ' "Internal" always sits at index 0 with value "0" and is the default selection. Its empty
         ' maintenance attributes keep the maintenance window hidden.
-        Sites.Items.Insert(0, cbItem3)
+        Sites.Items.Insert(0, cbInternal)
         Sites.DataBind()
 
         dt.Dispose()
@@ -177,10 +177,10 @@ Partial Class passwords_discovery_addaccountjob
 
         Dim intCounter As Integer
         Dim dt As DataTable
-        Dim strHostType, argType As String
+        Dim strHostType, strJobType As String
 
         intCounter = 0
-        argType = ""
+        strJobType = ""
         dt = New DataTable
         strHostType = ""
 
@@ -195,7 +195,7 @@ Partial Class passwords_discovery_addaccountjob
             ' the remaining Query calls after this.
             Response.Redirect("/error/recordnotfound.aspx", False)
         Else
-            argType = Request.QueryString("JobType")
+            strJobType = Request.QueryString("JobType")
 
             Dim cbItem As RadComboBoxItem
 
@@ -204,7 +204,7 @@ Partial Class passwords_discovery_addaccountjob
                 cbItem.Text = dr("HostType").ToString
                 cbItem.Value = dr("HostType").ToString
                 ' An unrecognised JobType matches no case and leaves HostTypes empty.
-                Select Case argType
+                Select Case strJobType
                     Case "CiscoIOS"
                         If dr("HostType").ToString = "Router" Or dr("HostType").ToString = "Switch" Then
                             HostTypes.Items.Insert(intCounter, cbItem)
@@ -277,7 +277,7 @@ Partial Class passwords_discovery_addaccountjob
 
         Dim intCounter As Integer
         Dim dt As DataTable
-        Dim strHostType, argType As String
+        Dim strHostType, strJobType As String
 
         intCounter = 0
         dt = New DataTable
@@ -287,8 +287,8 @@ Partial Class passwords_discovery_addaccountjob
         ' It also drops any operating systems that were already checked.
         OperatingSystems.Items.Clear()
 
-        argType = Request.QueryString("JobType")
-        Select Case argType
+        strJobType = Request.QueryString("JobType")
+        Select Case strJobType
             Case "CiscoIOS"
                 dt = Passwordstate.OperatingSystem.QueryOperatingSystemsByOperatingSystem("Cisco IOS")
             Case "HPH3C"
@@ -469,12 +469,12 @@ Partial Class passwords_discovery_addaccountjob
 
         ' The placeholder is inserted after sorting so it stays first. Its value "0" is what
         ' SaveButton_Click rejects.
-        Dim cbItem1 As New RadComboBoxItem
-        cbItem1.Text = "-- Select Password List --"
-        cbItem1.Value = "0"
-        cbItem1.Attributes.Add("EnablePasswordResetSchedule", "False")
-        cbItem1.Selected = True
-        PasswordListComboBox.Items.Insert(0, cbItem1)
+        Dim cbPlaceholder As New RadComboBoxItem
+        cbPlaceholder.Text = "-- Select Password List --"
+        cbPlaceholder.Value = "0"
+        cbPlaceholder.Attributes.Add("EnablePasswordResetSchedule", "False")
+        cbPlaceholder.Selected = True
+        PasswordListComboBox.Items.Insert(0, cbPlaceholder)
 
         If intCounter = 0 Then
             Dim radalert As String = "OpenPasswordListWarningWindow();"
@@ -531,10 +531,10 @@ Partial Class passwords_discovery_addaccountjob
 
         ' The placeholder is inserted after sorting so it stays at the top. Its value "0" is
         ' rejected by SaveButton_Click.
-        Dim cbItem4 As New RadComboBoxItem
-        cbItem4.Text = "-- Select Privileged Account Credential --"
-        cbItem4.Value = "0"
-        PrivilegedAccountCredential.Items.Insert(0, cbItem4)
+        Dim cbPlaceholder As New RadComboBoxItem
+        cbPlaceholder.Text = "-- Select Privileged Account Credential --"
+        cbPlaceholder.Value = "0"
+        PrivilegedAccountCredential.Items.Insert(0, cbPlaceholder)
 
         If intCounter = 0 Then
             Dim radalert As String = "OpenPrivilegedAccountWarningWindow();"
@@ -563,73 +563,73 @@ Partial Class passwords_discovery_addaccountjob
         End If
 
         'Create Colon delimated String of operating systems selected in the listView
-        Dim osHostTypes As String = ""
-        For Each hostos As RadComboBoxItem In OperatingSystems.CheckedItems
+        Dim strOperatingSystems As String = ""
+        For Each os As RadComboBoxItem In OperatingSystems.CheckedItems
             ' This builds a colon-separated list. For example, checking "A" and "B" gives "A:B"
             ' once the trailing colon is trimmed.
-            osHostTypes = osHostTypes & hostos.Value & ":"
+            strOperatingSystems = strOperatingSystems & os.Value & ":"
         Next
-        osHostTypes = osHostTypes.TrimEnd(":")
+        strOperatingSystems = strOperatingSystems.TrimEnd(":")
 
         ' Create Colon delimated String of hostTypes in the ListView
         Dim strHostTypes As String = ""
-        For Each hostos As RadComboBoxItem In HostTypes.CheckedItems
-            strHostTypes = strHostTypes & hostos.Value & ":"
+        For Each hostType As RadComboBoxItem In HostTypes.CheckedItems
+            strHostTypes = strHostTypes & hostType.Value & ":"
         Next
         strHostTypes = strHostTypes.TrimEnd(":")
 
 
         ' Query the scheduled start time of the discovery job
-        Dim intStartTime As String
+        Dim strStartTime As String
 
         ' The start time is saved as "hour:minute" using the combo values as they are, for example
         ' "9:30".
-        intStartTime = CheckInHour.SelectedValue & ":" & CheckInMin.SelectedValue
+        strStartTime = CheckInHour.SelectedValue & ":" & CheckInMin.SelectedValue
 
         Dim intValidationScriptID As Integer = 0
 
-        Dim ActionCallName As String = Request.QueryString("JobType")
+        Dim strActionName As String = Request.QueryString("JobType")
 
         scriptID = Scripts.SelectedValue
 
-        ' For an unrecognised JobType, ActionCallName keeps the raw query-string value and the
+        ' For an unrecognised JobType, strActionName keeps the raw query-string value and the
         ' validation script ID stays 0.
-        Select Case ActionCallName
+        Select Case strActionName
             Case "CiscoIOS"
-                ActionCallName = "Cisco IOS Accounts"
+                strActionName = "Cisco IOS Accounts"
                 intValidationScriptID = Passwordstate.Script.GetValidationScriptID("Validate Password for Cisco Account", True)
             Case "HPH3C"
-                ActionCallName = "HP H3C Accounts"
+                strActionName = "HP H3C Accounts"
                 intValidationScriptID = Passwordstate.Script.GetValidationScriptID("Validate Password for HP H3C Account", True)
             Case "Fortigate"
-                ActionCallName = "Fortigate Accounts"
+                strActionName = "Fortigate Accounts"
                 intValidationScriptID = Passwordstate.Script.GetValidationScriptID("Validate Password for Fortigate Account", True)
             Case "Juniper"
-                ActionCallName = "Juniper Junos Accounts"
+                strActionName = "Juniper Junos Accounts"
                 intValidationScriptID = Passwordstate.Script.GetValidationScriptID("Validate Password for Juniper Junos Account", True)
             Case "Linux"
-                ActionCallName = "Linux And Mac Accounts"
+                strActionName = "Linux And Mac Accounts"
                 intValidationScriptID = Passwordstate.Script.GetValidationScriptID("Validate Password for Linux Account", True)
             Case "MSSQL"
-                ActionCallName = "MS SQL Database Accounts"
+                strActionName = "MS SQL Database Accounts"
                 intValidationScriptID = Passwordstate.Script.GetValidationScriptID("Validate Password for SQL Account", True)
             Case "MySQL"
-                ActionCallName = "MySQL Database Accounts"
+                strActionName = "MySQL Database Accounts"
                 intValidationScriptID = Passwordstate.Script.GetValidationScriptID("Validate Password for MySQL Account", True)
             Case "MariaDB"
-                ActionCallName = "MariaDB Database Accounts"
+                strActionName = "MariaDB Database Accounts"
                 intValidationScriptID = Passwordstate.Script.GetValidationScriptID("Validate Password for MariaDB Account", True)
             Case "Oracle"
-                ActionCallName = "Oracle Database Accounts"
+                strActionName = "Oracle Database Accounts"
                 intValidationScriptID = Passwordstate.Script.GetValidationScriptID("Validate Password for Oracle Account", True)
             Case "PostgreSQL"
-                ActionCallName = "PostgreSQL Database Accounts"
+                strActionName = "PostgreSQL Database Accounts"
                 intValidationScriptID = Passwordstate.Script.GetValidationScriptID("Validate Password for PostgreSQL Account", True)
             Case "SonicWALL"
-                ActionCallName = "SonicWALL Accounts"
+                strActionName = "SonicWALL Accounts"
                 intValidationScriptID = Passwordstate.Script.GetValidationScriptID("Validate Password for SonicWALL Account", True)
             Case "WindowsAdmin"
-                ActionCallName = "Windows Local Admin Accounts"
+                strActionName = "Windows Local Admin Accounts"
                 intValidationScriptID = Passwordstate.Script.GetValidationScriptID("Validate Password for Windows Account", True)
         End Select
 
@@ -647,7 +647,7 @@ Partial Class passwords_discovery_addaccountjob
 
         ' GenRandomPassword, ResetPassword and ReportAllActivities must hold "True" or "False" for
         ' CBool to convert them.
-        Passwordstate.DiscoveryJob.AddAccountDiscoveryJob(JobName.Text, JobDescription.Text, InitialPassword.Text, Title_Field.Text, Description.Text, PasswordListComboBox.SelectedValue, scriptID, PrivilegedAccountCredential.SelectedValue, osHostTypes, DiscoveryHour.SelectedValue, DiscoveryMinute.SelectedValue, Interval.SelectedValue, DayOfWeek.SelectedValue, DayOfMonth.SelectedValue, SimulationMode.Checked, AccountsToDiscover.Text, AccountsToExclude.Text, PasswordResetEnabled.Checked, HeartbeatEnabled.Checked, RequiresCheckOut.Checked, ChangeOnCheckin.Checked, intStartTime, CBool(GenRandomPassword.SelectedValue), CBool(ResetPassword.SelectedValue), strHostTypes, ActionCallName, intValidationScriptID, IncHostName.Text, IncTagName.Text, ExcHostName.Text, ExcTagName.Text, Sites.SelectedValue, nextRunDate, strAdminGroupName, CBool(ReportAllActivities.SelectedValue))
+        Passwordstate.DiscoveryJob.AddAccountDiscoveryJob(JobName.Text, JobDescription.Text, InitialPassword.Text, Title_Field.Text, Description.Text, PasswordListComboBox.SelectedValue, scriptID, PrivilegedAccountCredential.SelectedValue, strOperatingSystems, DiscoveryHour.SelectedValue, DiscoveryMinute.SelectedValue, Interval.SelectedValue, DayOfWeek.SelectedValue, DayOfMonth.SelectedValue, SimulationMode.Checked, AccountsToDiscover.Text, AccountsToExclude.Text, PasswordResetEnabled.Checked, HeartbeatEnabled.Checked, RequiresCheckOut.Checked, ChangeOnCheckin.Checked, strStartTime, CBool(GenRandomPassword.SelectedValue), CBool(ResetPassword.SelectedValue), strHostTypes, strActionName, intValidationScriptID, IncHostName.Text, IncTagName.Text, ExcHostName.Text, ExcTagName.Text, Sites.SelectedValue, nextRunDate, strAdminGroupName, CBool(ReportAllActivities.SelectedValue))
 
         ' Redirect without False ends the response, so nothing runs after the job is added.
         Response.Redirect("default.aspx")
@@ -681,21 +681,21 @@ Partial Class passwords_discovery_addaccountjob
         End If
 
         If Interval.SelectedValue = "M" Then
-            Dim strMonth, strYear As Integer
-            strYear = scheduleDate.Year
-            strMonth = scheduleDate.Month
+            Dim intMonth, intYear As Integer
+            intYear = scheduleDate.Year
+            intMonth = scheduleDate.Month
             ' Value "0" marks a last-day-of-month job rather than a fixed day.
             If DayOfMonth.SelectedValue = "0" Then
                 ' This is a last of month job
-                scheduleDate = GetLastDayOfMonth(strMonth, strYear)
+                scheduleDate = GetLastDayOfMonth(intMonth, intYear)
                 nextRunTime = scheduleDate.AddHours(DiscoveryHour.SelectedValue).AddMinutes(DiscoveryMinute.SelectedValue)
                 If nextRunTime < Passwordstate.Common.GetCurrentDateTime() Then
                     ' If this month's run time has already passed, the run moves to the last day of next month.
-                    nextRunTime = GetLastDayOfMonth(strMonth + 1, strYear).AddHours(DiscoveryHour.SelectedValue).AddMinutes(DiscoveryMinute.SelectedValue)
+                    nextRunTime = GetLastDayOfMonth(intMonth + 1, intYear).AddHours(DiscoveryHour.SelectedValue).AddMinutes(DiscoveryMinute.SelectedValue)
                 End If
             Else
                 ' This is not a last of month job
-                Dim strDate As String = strYear.ToString & "-" & strMonth.ToString & "-" & DayOfMonth.SelectedValue.ToString
+                Dim strDate As String = intYear.ToString & "-" & intMonth.ToString & "-" & DayOfMonth.SelectedValue.ToString
                 Dim isValid As Boolean = False
                 ' Catches days the month does not have. For example, day 31 in month 4 builds
                 ' "year-4-31", which is not a date, so the job falls back to the last day of the
@@ -703,14 +703,14 @@ Partial Class passwords_discovery_addaccountjob
                 isValid = IsDate(strDate)
 
                 If isValid Then
-                    scheduleDate = (strYear & "-" & strMonth & "-" & DayOfMonth.SelectedValue)
+                    scheduleDate = (intYear & "-" & intMonth & "-" & DayOfMonth.SelectedValue)
                 Else
-                    scheduleDate = GetLastDayOfMonth(strMonth, strYear)
+                    scheduleDate = GetLastDayOfMonth(intMonth, intYear)
                 End If
                 nextRunTime = scheduleDate.AddHours(DiscoveryHour.SelectedValue).AddMinutes(DiscoveryMinute.SelectedValue)
                 If nextRunTime < Passwordstate.Common.GetCurrentDateTime() Then
                     ' A day that this month lacks is in the next one, as every shorter month is followed by one of 31 days.
-                    nextRunTime = If(isValid, nextRunTime.AddMonths(1), DateSerial(strYear, strMonth + 1, DayOfMonth.SelectedValue).AddHours(DiscoveryHour.SelectedValue).AddMinutes(DiscoveryMinute.SelectedValue))
+                    nextRunTime = If(isValid, nextRunTime.AddMonths(1), DateSerial(intYear, intMonth + 1, DayOfMonth.SelectedValue).AddHours(DiscoveryHour.SelectedValue).AddMinutes(DiscoveryMinute.SelectedValue))
                 End If
             End If
         End If
