@@ -177,12 +177,10 @@ Partial Class passwords_discovery_addaccountjob
 
         Dim intCounter As Integer
         Dim dt As DataTable
-        Dim strHostType, strJobType As String
+        Dim strJobType As String
 
         intCounter = 0
         strJobType = ""
-        dt = New DataTable
-        strHostType = ""
 
         Dim hostTypeList(0) As String
         hostTypeList(0) = ""
@@ -190,7 +188,7 @@ Partial Class passwords_discovery_addaccountjob
         dt = Passwordstate.HostType.QueryHostTypes(hostTypeList)
 
         If dt.Rows.Count = 0 Then
-            HttpContext.Current.Session("FunctionCall") = "Page = " & Page.Request.Url.AbsolutePath & ", Method = " & System.Reflection.MethodBase.GetCurrentMethod().Name.ToString
+            HttpContext.Current.Session("FunctionCall") = "Page = " & Page.Request.Url.AbsolutePath & ", Method = " & System.Reflection.MethodBase.GetCurrentMethod().Name
             ' Redirect with False does not end the response. Page_Load carries on and still runs
             ' the remaining Query calls after this.
             Response.Redirect("/error/recordnotfound.aspx", False)
@@ -277,11 +275,10 @@ Partial Class passwords_discovery_addaccountjob
 
         Dim intCounter As Integer
         Dim dt As DataTable
-        Dim strHostType, strJobType As String
+        Dim strJobType As String
 
         intCounter = 0
         dt = New DataTable
-        strHostType = ""
 
         ' Clearing first lets the host-type change handler rerun this without duplicating items.
         ' It also drops any operating systems that were already checked.
@@ -312,7 +309,6 @@ Partial Class passwords_discovery_addaccountjob
                 dt = Passwordstate.OperatingSystem.QueryOperatingSystemsByHostType(arrHostType)
             Case "MySQL"
                 ' Check to see if any OS's are selected, that are not Windows or Linux hosttypes, Just in-case a user deleted some host types
-                Dim osHostTypes As String = ""
                 Dim bolWindows, bolLinux As Boolean
                 bolWindows = False
                 bolLinux = False
@@ -320,10 +316,10 @@ Partial Class passwords_discovery_addaccountjob
                 ' Only the MySQL case reads the checked host types, so the OS list can be narrowed
                 ' to Windows or Linux. All other job types ignore the host type selection here.
                 For Each hostType As RadComboBoxItem In HostTypes.CheckedItems
-                    If hostType.Value.ToString = "Windows" Then
+                    If hostType.Value = "Windows" Then
                         bolWindows = True
                     End If
-                    If hostType.Value.ToString = "Linux" Then
+                    If hostType.Value = "Linux" Then
                         bolLinux = True
                     End If
                 Next
@@ -363,7 +359,7 @@ Partial Class passwords_discovery_addaccountjob
         End Select
 
         If dt.Rows.Count = 0 Then
-            HttpContext.Current.Session("FunctionCall") = "Page = " & Page.Request.Url.AbsolutePath & ", Method = " & System.Reflection.MethodBase.GetCurrentMethod().Name.ToString
+            HttpContext.Current.Session("FunctionCall") = "Page = " & Page.Request.Url.AbsolutePath & ", Method = " & System.Reflection.MethodBase.GetCurrentMethod().Name
             ' Redirect with False does not end the response, so Page_Load keeps going after this
             ' redirect too.
             Response.Redirect("/error/recordnotfound.aspx", False)
@@ -480,7 +476,7 @@ Partial Class passwords_discovery_addaccountjob
             Dim radalert As String = "OpenPasswordListWarningWindow();"
             ' This shares type and key "JavaScript" with the other warning scripts. When two
             ' register in one request, only the first one registered is emitted.
-            ScriptManager.RegisterStartupScript(Me, Me.GetType(), "JavaScript", radalert.ToString(), True)
+            ScriptManager.RegisterStartupScript(Me, Me.GetType(), "JavaScript", radalert, True)
         End If
 
     End Sub
@@ -540,7 +536,7 @@ Partial Class passwords_discovery_addaccountjob
             Dim radalert As String = "OpenPrivilegedAccountWarningWindow();"
             ' Uses the same key as the password list warning. On a site change this one registers
             ' first, and on first load it registers second.
-            ScriptManager.RegisterStartupScript(Me, Me.GetType(), "JavaScript", radalert.ToString(), True)
+            ScriptManager.RegisterStartupScript(Me, Me.GetType(), "JavaScript", radalert, True)
         End If
 
     End Sub
@@ -656,7 +652,6 @@ Partial Class passwords_discovery_addaccountjob
     Function GetNextAgentSchedule() As DateTime
         ' Get the next run date and time of the job
         Dim nextRunTime As DateTime
-        Dim currentRunTime As DateTime
 
         Dim scheduleDate As DateTime = Passwordstate.Common.GetCurrentDateTime().Date
 
@@ -695,7 +690,7 @@ Partial Class passwords_discovery_addaccountjob
                 End If
             Else
                 ' This is not a last of month job
-                Dim strDate As String = intYear.ToString & "-" & intMonth.ToString & "-" & DayOfMonth.SelectedValue.ToString
+                Dim strDate As String = intYear & "-" & intMonth & "-" & DayOfMonth.SelectedValue
                 Dim isValid As Boolean = False
                 ' Catches days the month does not have. For example, day 31 in month 4 builds
                 ' "year-4-31", which is not a date, so the job falls back to the last day of the
@@ -703,7 +698,7 @@ Partial Class passwords_discovery_addaccountjob
                 isValid = IsDate(strDate)
 
                 If isValid Then
-                    scheduleDate = (intYear & "-" & intMonth & "-" & DayOfMonth.SelectedValue)
+                    scheduleDate = strDate
                 Else
                     scheduleDate = GetLastDayOfMonth(intMonth, intYear)
                 End If
@@ -715,10 +710,9 @@ Partial Class passwords_discovery_addaccountjob
             End If
         End If
 
-        currentRunTime = nextRunTime
         ' If Interval holds none of D, W or M, nextRunTime was never assigned, and the default
         ' DateTime is returned.
-        GetNextAgentSchedule = currentRunTime
+        Return nextRunTime
 
     End Function
 
@@ -737,7 +731,7 @@ Partial Class passwords_discovery_addaccountjob
             ' enabled.
             If PasswordListComboBox.SelectedItem.Attributes("EnablePasswordResetSchedule") = "False" Then
                 Dim radalert As String = "ShowResetOptionsWarning();"
-                ScriptManager.RegisterStartupScript(Me, Me.GetType(), "JavaScript", radalert.ToString(), True)
+                ScriptManager.RegisterStartupScript(Me, Me.GetType(), "JavaScript", radalert, True)
             End If
         End If
     End Sub
