@@ -37,7 +37,7 @@ Partial Public Class passwords_discovery_addaccountjob_aspx
         __ctrl.Visible = False
         Dim __ctrl1 As Global.System.Web.UI.LiteralControl
         __ctrl1 = Me.__BuildControl__control46()
-        Dim __parser As Global.System.Web.UI.IParserAccessor = CType(__ctrl, Global.System.Web.UI.IParserAccessor)
+        Dim __parser As Global.System.Web.UI.IParserAccessor = __ctrl
         __parser.AddParsedSubObject(__ctrl1)
         Dim __ctrl2 As Global.System.Web.UI.WebControls.TextBox
         __ctrl2 = Me.__BuildControlAdminGroupName()
@@ -66,7 +66,7 @@ Partial Public Class passwords_discovery_addaccountjob_aspx
         CType(__ctrl, Global.System.Web.UI.IAttributeAccessor).SetAttribute("style", "padding: 10px 5px 10px 5px;")
         Dim __ctrl1 As Global.System.Web.UI.LiteralControl
         __ctrl1 = Me.__BuildControl__control37()
-        Dim __parser As Global.System.Web.UI.IParserAccessor = CType(__ctrl, Global.System.Web.UI.IParserAccessor)
+        Dim __parser As Global.System.Web.UI.IParserAccessor = __ctrl
         __parser.AddParsedSubObject(__ctrl1)
         Dim __ctrl2 As Global.Telerik.Web.UI.RadComboBox
         __ctrl2 = Me.__BuildControlHostTypes()

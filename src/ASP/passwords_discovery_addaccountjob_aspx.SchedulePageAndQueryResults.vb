@@ -158,8 +158,8 @@ Partial Public Class passwords_discovery_addaccountjob_aspx
     Private Function __BuildControlSchedulePage() As Global.Telerik.Web.UI.RadPageView
         Dim page As New Global.Telerik.Web.UI.RadPageView()
         Me.SchedulePage = page
-        CType(page, Control).ApplyStyleSheetSkin(Me)
-        CType(page, Control).ID = "SchedulePage"
+        page.ApplyStyleSheetSkin(Me)
+        page.ID = "SchedulePage"
         Dim intro As LiteralControl = Me.__BuildControl__control113()
         Dim parser As IParserAccessor = page
         parser.AddParsedSubObject(intro)
@@ -261,7 +261,6 @@ Partial Public Class passwords_discovery_addaccountjob_aspx
 
     Public Sub __DataBind__control268(ByVal sender As Object, ByVal e As EventArgs)
         Dim target As DataBoundLiteralControl = CType(sender, DataBoundLiteralControl)
-        Dim container As Global.Telerik.Web.UI.GridItem = CType(target.BindingContainer, Global.Telerik.Web.UI.GridItem)
         target.SetDataBoundString(0, Convert.ToString(Me.Eval("HostID"), Global.System.Globalization.CultureInfo.CurrentCulture))
     End Sub
 
@@ -281,12 +280,12 @@ Partial Public Class passwords_discovery_addaccountjob_aspx
         Dim column As New Global.Telerik.Web.UI.GridTemplateColumn()
         column.ItemTemplate = New CompiledBindableTemplateBuilder(New BuildTemplateMethod(AddressOf Me.__BuildControl__control267), Nothing)
         column.DataField = "HostID"
-        CType(column, Global.Telerik.Web.UI.GridColumn).UniqueName = "HostID"
-        CType(column, Global.Telerik.Web.UI.GridColumn).SortExpression = "HostID"
-        CType(column, Global.Telerik.Web.UI.GridColumn).HeaderText = "HostID"
-        CType(column, Global.Telerik.Web.UI.GridColumn).DataType = GetType(Integer)
-        CType(column, Global.Telerik.Web.UI.GridColumn).Visible = False
-        Me.__BuildControl__control269(CType(column, Global.Telerik.Web.UI.GridColumn).ItemStyle)
+        column.UniqueName = "HostID"
+        column.SortExpression = "HostID"
+        column.HeaderText = "HostID"
+        column.DataType = GetType(Integer)
+        column.Visible = False
+        Me.__BuildControl__control269(column.ItemStyle)
         Return column
     End Function
 
@@ -324,7 +323,6 @@ Partial Public Class passwords_discovery_addaccountjob_aspx
 
     Public Sub __DataBind__control274(ByVal sender As Object, ByVal e As EventArgs)
         Dim target As DataBoundLiteralControl = CType(sender, DataBoundLiteralControl)
-        Dim container As Global.Telerik.Web.UI.GridItem = CType(target.BindingContainer, Global.Telerik.Web.UI.GridItem)
         target.SetDataBoundString(0, Convert.ToString(Global.System.Web.HttpUtility.HtmlEncode(Me.Eval("HostName")), Global.System.Globalization.CultureInfo.CurrentCulture))
     End Sub
 
@@ -343,13 +341,13 @@ Partial Public Class passwords_discovery_addaccountjob_aspx
     Private Function __BuildControl__control270() As Global.Telerik.Web.UI.GridTemplateColumn
         Dim column As New Global.Telerik.Web.UI.GridTemplateColumn()
         column.ItemTemplate = New CompiledBindableTemplateBuilder(New BuildTemplateMethod(AddressOf Me.__BuildControl__control271), Nothing)
-        CType(column, Global.Telerik.Web.UI.GridColumn).UniqueName = "HostName"
+        column.UniqueName = "HostName"
         column.DataField = "HostName"
-        CType(column, Global.Telerik.Web.UI.GridColumn).SortExpression = "HostName"
-        CType(column, Global.Telerik.Web.UI.GridColumn).HeaderText = "Host Name"
-        CType(column, Global.Telerik.Web.UI.GridColumn).HeaderStyle.HorizontalAlign = HorizontalAlign.Left
-        CType(column, Global.Telerik.Web.UI.GridColumn).ItemStyle.HorizontalAlign = HorizontalAlign.Left
-        CType(column, Global.Telerik.Web.UI.GridColumn).ItemStyle.Wrap = False
+        column.SortExpression = "HostName"
+        column.HeaderText = "Host Name"
+        column.HeaderStyle.HorizontalAlign = HorizontalAlign.Left
+        column.ItemStyle.HorizontalAlign = HorizontalAlign.Left
+        column.ItemStyle.Wrap = False
         Return column
     End Function
 
@@ -395,24 +393,24 @@ Partial Public Class passwords_discovery_addaccountjob_aspx
 
     <DebuggerNonUserCode()>
     Private Sub __BuildControl__control278(ByVal __ctrl As Global.Telerik.Web.UI.GridFilterMenu)
-        CType(__ctrl, Global.Telerik.Web.UI.RadDataBoundControl).Skin = "Metro"
-        CType(__ctrl, Global.Telerik.Web.UI.RadDataBoundControl).EnableTheming = True
-        Me.__BuildControl__control279(CType(__ctrl, Global.Telerik.Web.UI.RadMenu).CollapseAnimation)
+        __ctrl.Skin = "Metro"
+        __ctrl.EnableTheming = True
+        Me.__BuildControl__control279(__ctrl.CollapseAnimation)
     End Sub
 
     <DebuggerNonUserCode()>
     Private Function __BuildControlRadGrid1() As Global.Telerik.Web.UI.RadGrid
         Dim grid As New Global.Telerik.Web.UI.RadGrid()
         Me.RadGrid1 = grid
-        CType(grid, Control).ApplyStyleSheetSkin(Me)
-        CType(grid, Control).ID = "RadGrid1"
+        grid.ApplyStyleSheetSkin(Me)
+        grid.ID = "RadGrid1"
         grid.AllowPaging = False
         grid.AllowSorting = True
         grid.Skin = "Metro"
         grid.AutoGenerateColumns = False
         grid.ShowStatusBar = True
         grid.EnableLinqExpressions = False
-        CType(grid, Global.Telerik.Web.UI.RadCompositeDataBoundControl).Height = New Unit(310, UnitType.Pixel)
+        grid.Height = New Unit(310, UnitType.Pixel)
         grid.Width = New Unit(950, UnitType.Pixel)
         Me.__BuildControl__control264(grid.MasterTableView)
         Me.__BuildControl__control275(grid.GroupingSettings)
@@ -433,8 +431,8 @@ Partial Public Class passwords_discovery_addaccountjob_aspx
     Private Function __BuildControlQueryResultsTab() As Global.Telerik.Web.UI.RadPageView
         Dim page As New Global.Telerik.Web.UI.RadPageView()
         Me.QueryResultsTab = page
-        CType(page, Control).ApplyStyleSheetSkin(Me)
-        CType(page, Control).ID = "QueryResultsTab"
+        page.ApplyStyleSheetSkin(Me)
+        page.ID = "QueryResultsTab"
         CType(page, IAttributeAccessor).SetAttribute("style", "background-color: White; z-index: 100;")
         Dim intro As LiteralControl = Me.__BuildControl__control261()
         Dim parser As IParserAccessor = page
