@@ -5,11 +5,9 @@ Namespace Telerik.Web.UI
     Public Enum RadComboBoxSort
         None
         Ascending
-        Descending
     End Enum
 
     Public Enum RadComboBoxFilter
-        None
         Contains
     End Enum
 
@@ -89,7 +87,6 @@ Namespace Telerik.Web.UI
         Public Sub SortItems()
             If Sort = RadComboBoxSort.None Then Return
             Dim sorted = Items.OrderBy(Function(i) i.Text, StringComparer.CurrentCulture).ToList()
-            If Sort = RadComboBoxSort.Descending Then sorted.Reverse()
             Items.Clear()
             sorted.ForEach(AddressOf Items.Add)
         End Sub

@@ -7,7 +7,6 @@ Namespace Telerik.Web.UI
     End Enum
 
     Public Enum AnimationType
-        None
         OutQuint
     End Enum
 
